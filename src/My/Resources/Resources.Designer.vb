@@ -246,6 +246,18 @@ Namespace My.Resources
         '<summary>
         '  Looks up a localized resource of type System.Drawing.Bitmap.
         '</summary>
+        Friend ReadOnly Property melrino03() As System.Drawing.Bitmap
+            
+            Get
+                Dim obj As Object = ResourceManager.GetObject("melrino03", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+            
+        End Property
+        
+        '<summary>
+        '  Looks up a localized resource of type System.Drawing.Bitmap.
+        '</summary>
         Friend ReadOnly Property Syrien__latakia__ugarit_() As System.Drawing.Bitmap
             
             Get
