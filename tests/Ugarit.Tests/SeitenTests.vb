@@ -7,8 +7,9 @@ Public Class SeitenTests
         Dim seite = knopf.FindForm()
         knopf.PerformClick()
         Assert.True(seite.IsDisposed)
-        Assert.NotNull(Offen(Of T)())
-        Return Offen(Of T)()
+        Dim ziel = Offen(Of T)()
+        Assert.NotNull(ziel)
+        Return ziel
     End Function
 
     Private Shared Sub ZeigtTexte(ParamArray ByVal labels As Label())
