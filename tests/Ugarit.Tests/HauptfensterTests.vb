@@ -20,7 +20,9 @@ Public Class HauptfensterTests
     Public Sub DruckerVorhandenSaysPrinterThenSoundCard()
         Dim haupt = Zeige(Of Form1)()
         Dim texte = Meldungen(Sub() haupt.Button4.PerformClick())
-        Assert.Equal({If(haupt.IsPrinter(), "Drucker vorhanden", " kein Drucker an!"), "keine Soundkarte vorhanden"}, texte)
+        Dim pcm = "/proc/asound/pcm"
+        Dim soundkarte = IO.File.Exists(pcm) AndAlso IO.File.ReadLines(pcm).Any(Function(z) z.Contains("playback"))
+        Assert.Equal({If(haupt.IsPrinter(), "Drucker vorhanden", " kein Drucker an!"), If(soundkarte, " Soundkarte vorhanden !", "keine Soundkarte vorhanden")}, texte)
     End Sub
 
     <Fact>
@@ -67,6 +69,22 @@ Public Class HauptfensterTests
 
     <Fact>
     Public Sub ChefSpeaksHisGreeting()
-        Klick(Zeige(Of Form1)().PictureBox1)
+        ' An espeak-ng first on PATH that writes each argument it is handed on a line of its own.
+        Dim verzeichnis = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(verzeichnis)
+        Dim gesprochen = IO.Path.Combine(verzeichnis, "gesprochen.txt")
+        Dim espeak = IO.Path.Combine(verzeichnis, "espeak-ng")
+        IO.File.WriteAllText(espeak, "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" > '" & gesprochen & "'" & vbLf)
+        Process.Start("chmod", "+x " & espeak).WaitForExit()
+        Dim pfad = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", verzeichnis & IO.Path.PathSeparator & pfad)
+        Try
+            Klick(Zeige(Of Form1)().PictureBox1)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", pfad)
+        End Try
+        Dim argumente = IO.File.ReadAllText(gesprochen)
+        IO.Directory.Delete(verzeichnis, True)
+        Assert.Equal("Hello - i am - Chef" & vbLf, argumente)
     End Sub
 End Class
