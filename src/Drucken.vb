@@ -15,7 +15,7 @@ Public Class Drucken
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        PrintDocument1.Print()
+        If OpenFileDialog1.FileName <> "" Then PrintDocument1.Print()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint

@@ -15,7 +15,9 @@ Public Class Install1
     ''' </summary>
     Public Sub Installieren(ByVal Ordner As String)
         For Each Datei As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath)
-            My.Computer.FileSystem.CopyFile(Datei, IO.Path.Combine(Ordner, IO.Path.GetFileName(Datei)), True)
+            Dim Ziel As String = IO.Path.GetFullPath(IO.Path.Combine(Ordner, IO.Path.GetFileName(Datei)))
+            ' In the program's own folder the file is already there; copying it onto itself would empty it.
+            If Ziel <> Datei Then My.Computer.FileSystem.CopyFile(Datei, Ziel, True)
         Next
         MsgBox("Ugarit ist installiert in " & Ordner)
     End Sub

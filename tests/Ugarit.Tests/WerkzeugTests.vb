@@ -17,6 +17,7 @@ Public Class WerkzeugTests
         Dim datei = IO.Path.GetTempFileName()
         IO.File.WriteAllLines(datei, Enumerable.Range(1, 150).Select(Function(i) "Zeile " & i))
         Dim druck = Zeige(Of Drucken)()
+        Assert.Equal(0, GedruckteZeilen(druck.PrintDocument1, druck.Button3))
         Waehlen(druck.OpenFileDialog1, datei)
         Assert.Equal(datei, druck.Label1.Text)
         Assert.Equal(150, GedruckteZeilen(druck.PrintDocument1, druck.Button3))
@@ -43,5 +44,10 @@ Public Class WerkzeugTests
         Assert.True(IO.File.Exists(IO.Path.Combine(ziel, "Ugarit.exe")))
         Assert.True(IO.File.Exists(IO.Path.Combine(ziel, "Readme - mehrzeilig.dat")))
         Assert.Single(Meldungen(Sub() install.Installieren(ziel)))
+        ' Installed into its own folder, the program keeps every file whole.
+        Dim laengen = Function() IO.Directory.GetFiles(Ordner).Select(Function(d) New IO.FileInfo(d).Length).ToList()
+        Dim vorher = laengen()
+        Assert.Single(Meldungen(Sub() install.Installieren(Ordner)))
+        Assert.Equal(vorher, laengen())
     End Sub
 End Class
