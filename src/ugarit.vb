@@ -24,19 +24,19 @@ Public Class ugarit
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
-        Dim F4 As New Form5
-        F4.Show()
+        Dim F5 As New Form5
+        F5.Show()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Close()
-        Dim F3 As New Form18
-        F3.Show()
+        Dim F18 As New Form18
+        F18.Show()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Close()
-        Dim F3 As New Form16
-        F3.Show()
+        Dim F16 As New Form16
+        F16.Show()
     End Sub
 End Class
