@@ -8,8 +8,7 @@ Public Class Form1
   Private Function Soundkarte() As Boolean
     ' Only output devices are counted, so a machine with recording hardware alone still gives
     ' False.
-    Dim bSoundCard As Boolean = waveOutGetNumDevs() > 0
-    Return bSoundCard
+    Return waveOutGetNumDevs() > 0
   End Function
 
   ''' <summary>
@@ -20,13 +19,8 @@ Public Class Form1
 
     Try
 
-      Dim pInstalledPrinters As System.Drawing.Printing.PrinterSettings. _
-      StringCollection
-
       ' This lists printers installed in Windows, which need not be switched on or connected.
-      pInstalledPrinters = System.Drawing.Printing.PrinterSettings.InstalledPrinters()
-
-      Return (pInstalledPrinters.Count > 0)
+      Return System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0
 
     Catch ex As Exception
 
